@@ -44,6 +44,8 @@ Public Class frmSeleccionador
         Visor.MdiParent = Me.MdiParent
         complementos.Nombre = NombrePaciente
         Visor.NombreForm = "Receta de " & complementos.Nombre
+        ' Un informe guardado se abre con el nombre de su fichero, y se guarda sobre el mismo.
+        If TypeOf Me Is frmInformesGuardados Then Visor.NombreForm = Lista.SelectedItem
         Visor.Planti = Donde & "\" & Lista.SelectedItem & ".rtf"
         Visor.Show()
         Me.Close()
