@@ -15,12 +15,13 @@ Public Class frmEstadisticas
     Dim Compañia(complementos.NumeroPacientes + 100) As String
     ''' <summary>
     ''' Tables of distinct names and their counts. An empty name marks the first free slot, since in
-    ''' VB an unset string compares equal to "".
+    ''' VB an unset string compares equal to "". The charts read the first eight slots, so there
+    ''' are always at least eight.
     ''' </summary>
-    Dim ContadorCadenaCompañia(complementos.NumeroPacientes) As String
-    Dim ContadorNumeroCompañia(complementos.NumeroPacientes) As Integer
-    Dim ContadorCadenaCiudad(complementos.NumeroPacientes) As String
-    Dim ContadorNumeroCiudad(complementos.NumeroPacientes) As Integer
+    Dim ContadorCadenaCompañia(complementos.NumeroPacientes + 7) As String
+    Dim ContadorNumeroCompañia(complementos.NumeroPacientes + 7) As Integer
+    Dim ContadorCadenaCiudad(complementos.NumeroPacientes + 7) As String
+    Dim ContadorNumeroCiudad(complementos.NumeroPacientes + 7) As Integer
     Dim GrupoEdad(7) As Integer
     Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
         ' Nothing is drawn until a button has filled Titulo, Valores and Valor.
@@ -174,7 +175,7 @@ Public Class frmEstadisticas
         Dim x As String
 
         '*********************** comparamos los datos que ya tenemos vcargados
-        For a = 0 To NumeroPacientes
+        For a = 0 To NumeroPacientes - 1
             For b = 0 To NumeroPacientes
                 ' The first match wins. A name not yet seen takes the first empty slot, so used
                 ' entries stay packed from slot 0.
@@ -188,7 +189,7 @@ Public Class frmEstadisticas
                 End If
             Next
         Next
-        For a = 0 To NumeroPacientes
+        For a = 0 To NumeroPacientes - 1
             For b = 0 To NumeroPacientes
                 If ContadorCadenaCiudad(b) = Ciudad(a) Then
                     ContadorNumeroCiudad(b) += 1
@@ -200,7 +201,7 @@ Public Class frmEstadisticas
                 End If
             Next
         Next
-        For c = 0 To NumeroPacientes
+        For c = 0 To NumeroPacientes - 1
             ' "???" marks a blank or future birth date and is counted in the "No indicada" group.
             If Nacimiento(c) = "???" Then
                 GrupoEdad(7) = GrupoEdad(7) + 1
