@@ -5,7 +5,8 @@ Public Class frmPaciente
     Public Icono As Icon ' icono original
     Public Icono1 As Icon ' icono de alerta
     ''' <summary>
-    ''' While True, FormClosing applies complementos.Guardamos. Only the Ctrl+S path sets it False.
+    ''' While True, FormClosing applies complementos.Guardamos. The Ctrl+S path and FormClosing itself
+    ''' set it False.
     ''' </summary>
     Dim Cerrar As Boolean
     Dim parity As Integer
@@ -41,6 +42,7 @@ Public Class frmPaciente
                 Poblacion = MiStream.ReadLine
                 If Poblacion = "fin" Then Exit While Else txtPoblacion.Items.Add(Poblacion)
             End While
+            MiStream.Close()
         End If
 
 
@@ -52,6 +54,7 @@ Public Class frmPaciente
                 Compania = MiStream2.ReadLine
                 If Compania = "fin" Then Exit While Else txtCompañia.Items.Add(Compania)
             End While
+            MiStream2.Close()
         End If
 
         AbrePaciente()
@@ -316,6 +319,9 @@ Public Class frmPaciente
         Dim opción As String
 
         If Cerrar = True Then
+            ' Closing is never cancelled, so this runs once: on program exit Mono raises FormClosing
+            ' a second time for the same window.
+            Cerrar = False
             opción = complementos.Guardamos
             Select Case opción
                 Case "preguntar"

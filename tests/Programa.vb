@@ -7,7 +7,10 @@ Imports Pritavio
 ''' </summary>
 Module Programa
     Public Principal As Form1
-    Public EstaInicial As String
+    ''' <summary>
+    ''' Lo que dejo el primer arranque: la etiqueta Esta y los seis datos del medico.
+    ''' </summary>
+    Public Inicial As String()
     Private Listo As New AutoResetEvent(False)
     Private Respuestas As New Queue(Of DialogResult)
     Private WithEvents Reloj As System.Windows.Forms.Timer
@@ -18,7 +21,7 @@ Module Programa
 
     Sub UI(ByVal Pasos As Action)
         SyncLock Listo
-            If EstaInicial Is Nothing Then
+            If Inicial Is Nothing Then
                 Directory.CreateDirectory(Ruta("Sistema"))
                 Directory.CreateDirectory(Ruta("Pacientes"))
                 File.WriteAllLines(Ruta("Sistema/usuario.dat"), {"Dra. Prueba", "1234", "Calle Mayor 1", "Consulta Centro", "956000000", "Medicina general"})
@@ -38,10 +41,10 @@ Module Programa
     End Sub
 
     Private Sub Bucle()
-        Reloj = New System.Windows.Forms.Timer With {.Interval = 100}
+        Reloj = New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = Respuestas.Count > 0}
         Dim Nueva As Form1 = Global.Pritavio.My.MyProject.Forms.Form1
         AddHandler Nueva.Shown, Sub()
-                                    If EstaInicial Is Nothing Then EstaInicial = Nueva.Esta.Text
+                                    If Inicial Is Nothing Then Inicial = {Nueva.Esta.Text, Medico, Colegiado, Direccion, Consulta, Telefono, Especialidad}
                                     Principal = Nueva
                                     Listo.Set()
                                 End Sub
@@ -58,6 +61,19 @@ Module Programa
         Reloj.Start()
     End Sub
 
+    ''' <summary>
+    ''' Cierra el programa sin guardar y lo vuelve a arrancar; las preguntas del arranque se
+    ''' contestan con estos resultados.
+    ''' </summary>
+    Sub Reiniciar(ByVal ParamArray Resultados() As DialogResult)
+        UI(Sub()
+               complementos.Guardamos = "no guardar"
+               Principal.Close()
+               Array.ForEach(Resultados, AddressOf Respuestas.Enqueue)
+           End Sub)
+        UI(Sub() Assert.Equal(0, Pendientes()))
+    End Sub
+
     Function Pendientes() As Integer
         Return Respuestas.Count
     End Function
@@ -68,7 +84,7 @@ Module Programa
             Return
         End If
         For Each Modal As Form In Application.OpenForms
-            If Modal.Modal Then
+            If Modal.Modal AndAlso Not TypeOf Modal Is SplashScreen1 Then
                 Modal.DialogResult = Respuestas.Dequeue()
                 Return
             End If

@@ -40,6 +40,8 @@ Public Class PruebasHerramientas
     Sub EditarListas()
         UI(Sub()
                File.WriteAllLines(Ruta("Sistema/local.dat"), {"Jerez", "fin"})
+               Pacientes({"Ana Ruiz", ""})
+               AbrirPaciente("Ana Ruiz")
                Principal.EditorDeListaDeCiudadesPredeterminadasToolStripMenuItem1.PerformClick()
                Dim Editor = Ventana(Of frmEditorListas)()
                Assert.Equal("Editor de lista de ciudades predeterminadas", Editor.Text)
@@ -60,10 +62,11 @@ Public Class PruebasHerramientas
                Assert.Equal({"Cadiz", "Rota", "fin"}, File.ReadAllLines(Ruta("Sistema/local.dat")))
                Assert.True(Editor.IsDisposed)
                ' La ficha del paciente ofrece la lista guardada
-               Pacientes({"Ana Ruiz", ""})
+               Limpiar()
                Assert.Equal({"Cadiz", "Rota"}, AbrirPaciente("Ana Ruiz").txtPoblacion.Items.Cast(Of String)())
 
                ' Salir sin guardar deja el fichero como estaba
+               File.Delete(Ruta("Sistema/compa.dat"))
                Principal.EditorDeListaDeCompañiasPredeterminadasToolStripMenuItem.PerformClick()
                Editor = Ventana(Of frmEditorListas)()
                Editor.Nuevo.Text = "Sanitas"
