@@ -35,7 +35,8 @@ Public Class frmInforme
     Protected Sub Poner(ByVal Marca As String, ByVal Valor As String)
         Dim Posicion As Integer = txtInforme.Find(Marca)
         While Posicion >= 0
-            txtInforme.SelectedText = Valor & ""
+            txtInforme.Select(Posicion, Marca.Length)
+            txtInforme.SelectedText = (Valor & "").Replace(vbCrLf, vbLf)
             Posicion = txtInforme.Find(Marca)
         End While
     End Sub
