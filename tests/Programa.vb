@@ -63,15 +63,19 @@ Module Programa
 
     ''' <summary>
     ''' Cierra el programa sin guardar y lo vuelve a arrancar; las preguntas del arranque se
-    ''' contestan con estos resultados.
+    ''' contestan con estos resultados, y una pregunta de mas se cancela y falla la prueba.
     ''' </summary>
     Sub Reiniciar(ByVal ParamArray Resultados() As DialogResult)
         UI(Sub()
                complementos.Guardamos = "no guardar"
                Principal.Close()
-               Array.ForEach(Resultados, AddressOf Respuestas.Enqueue)
+               Array.ForEach(Resultados.Concat({DialogResult.Cancel}).ToArray(), AddressOf Respuestas.Enqueue)
            End Sub)
-        UI(Sub() Assert.Equal(0, Pendientes()))
+        UI(Sub()
+               Dim Quedan As Integer = Pendientes()
+               Respuestas.Clear()
+               Assert.Equal(1, Quedan)
+           End Sub)
     End Sub
 
     Function Pendientes() As Integer
