@@ -26,6 +26,7 @@ Partial Class frmCalendario
         'Calendario
         '
         Me.Calendario.CalendarDimensions = New System.Drawing.Size(2, 1)
+        Me.Calendario.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Calendario.Location = New System.Drawing.Point(12, 12)
         Me.Calendario.MaxSelectionCount = 1
         Me.Calendario.Name = "Calendario"
@@ -34,7 +35,7 @@ Partial Class frmCalendario
         'Label1
         '
         Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(12, 190)
+        Me.Label1.Location = New System.Drawing.Point(12, 215)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(300, 13)
         Me.Label1.TabIndex = 1
@@ -44,7 +45,7 @@ Partial Class frmCalendario
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(460, 215)
+        Me.ClientSize = New System.Drawing.Size(520, 240)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Calendario)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow

@@ -13,6 +13,7 @@ Module Programa
     Public Inicial As String()
     Private Listo As New AutoResetEvent(False)
     Private Respuestas As New Queue(Of DialogResult)
+    Private Hilo As Thread
     Private WithEvents Reloj As System.Windows.Forms.Timer
 
     Function Ruta(ByVal Relativa As String) As String
@@ -30,7 +31,8 @@ Module Programa
                 Next
             End If
             If Principal Is Nothing OrElse Principal.IsDisposed Then
-                Dim Hilo As New Thread(AddressOf Bucle)
+                If Hilo Is Nothing Then AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf Terminar
+                Hilo = New Thread(AddressOf Bucle)
                 Hilo.IsBackground = True
                 Hilo.SetApartmentState(ApartmentState.STA)
                 Hilo.Start()
@@ -49,6 +51,19 @@ Module Programa
                                     Listo.Set()
                                 End Sub
         Application.Run(Nueva)
+    End Sub
+
+    ''' <summary>
+    ''' Cierra el programa al acabar las pruebas: si Mono tiene que abortar su hilo durante un
+    ''' dibujo, la salida se queda colgada.
+    ''' </summary>
+    Private Sub Terminar(ByVal sender As Object, ByVal e As EventArgs)
+        If Principal.IsDisposed Then Return
+        Principal.BeginInvoke(Sub()
+                                  complementos.Guardamos = "no guardar"
+                                  Application.Exit()
+                              End Sub)
+        Hilo.Join(10000)
     End Sub
 
     ''' <summary>

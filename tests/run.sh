@@ -7,10 +7,11 @@ dotnet build Pritavio.Tests.vbproj -c Release -nologo -v q || exit 1
 dir=$(mktemp -d)
 cp -r bin/Release/net48/. "$dir"
 cd "$dir" || exit 1
-MONO_IOMAP=all mono xunit.console.exe Pritavio.Tests.dll -noappdomain -parallel none -xml resultado.xml
+MONO_IOMAP=all timeout 900 mono xunit.console.exe Pritavio.Tests.dll -noappdomain -parallel none -xml resultado.xml
 rc=$?
 totals=$(grep -o '<assembly [^>]*>' resultado.xml 2>/dev/null)
 passed=$(echo "$totals" | grep -o ' passed="[0-9]*"' | grep -o '[0-9]*')
 failed=$(echo "$totals" | grep -o ' failed="[0-9]*"' | grep -o '[0-9]*')
+cd / && rm -rf "$dir"
 echo "${passed:-0} passed, ${failed:-0} failed"
 [ "$rc" = 0 ] && [ -n "$passed" ] && [ "${failed:-1}" = 0 ]
