@@ -121,6 +121,7 @@ Module Programa
     ''' Cierra sin guardar las ventanas hijas que dejo la prueba anterior.
     ''' </summary>
     Sub Limpiar()
+        Respuestas.Clear()
         complementos.Guardamos = "no guardar"
         Principal.CerrarTodosToolStripMenuItem.PerformClick()
         complementos.Guardamos = "preguntar"

@@ -19,9 +19,10 @@ Public Class PruebasSalir
     Sub SalirPreguntaPorCadaPaciente()
         UI(Sub()
                DosPacientesCambiados()
-               Contestar(DialogResult.Yes, DialogResult.Yes)
+               ' Una tercera pregunta se contestaria No y la prueba fallaria
+               Contestar(DialogResult.Yes, DialogResult.Yes, DialogResult.No)
                Principal.SalirToolStripMenuItem.PerformClick()
-               Assert.Equal(0, Pendientes())
+               Assert.Equal(1, Pendientes())
                Assert.True(Principal.IsDisposed)
                Assert.Equal({"cambio", "cambio"}, Historias())
            End Sub)
