@@ -362,7 +362,12 @@ Public Class Form1
         ' click does nothing.
         If System.IO.File.Exists(Application.StartupPath & "\Ayuda.htm") Then
             Dim objHelp As Process
-            objHelp = Process.Start(Application.StartupPath + "\Ayuda.htm")
+            Try
+                objHelp = Process.Start(Application.StartupPath + "\Ayuda.htm")
+            Catch ex As System.ComponentModel.Win32Exception
+                ' Mono no abre un documento con su programa asociado: se lo pasamos a xdg-open
+                objHelp = Process.Start("xdg-open", """" & IO.Path.Combine(Application.StartupPath, "Ayuda.htm") & """")
+            End Try
         End If
     End Sub
 

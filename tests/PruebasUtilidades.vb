@@ -48,12 +48,21 @@ Public Class PruebasUtilidades
     Sub AyudaSoloConSuPagina()
         UI(Sub()
                Assert.True(File.Exists(Ruta("Ayuda.htm")))
+               File.Delete(Ruta("xdg-open.txt"))
                File.Move(Ruta("Ayuda.htm"), Ruta("Ayuda.bak"))
                Try
                    Principal.AyudaDePritavioToolStripMenuItem.PerformClick()
                Finally
                    File.Move(Ruta("Ayuda.bak"), Ruta("Ayuda.htm"))
                End Try
+               ' Mono no abre la pagina con su programa asociado: se la pide a xdg-open
+               Principal.AyudaDePritavioToolStripMenuItem.PerformClick()
+               For Vuelta = 1 To 50
+                   If File.Exists(Ruta("xdg-open.txt")) Then Exit For
+                   Esperar(100)
+               Next
+               Assert.Equal({Path.Combine(Application.StartupPath, "Ayuda.htm")}, File.ReadAllLines(Ruta("xdg-open.txt")))
+               Assert.False(Principal.IsDisposed)
            End Sub)
     End Sub
 End Class

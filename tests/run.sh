@@ -7,7 +7,9 @@ dotnet build Pritavio.Tests.vbproj -c Release -nologo -v q || exit 1
 dir=$(mktemp -d)
 cp -r bin/Release/net48/. "$dir"
 cd "$dir" || exit 1
-MONO_IOMAP=all timeout 900 mono xunit.console.exe Pritavio.Tests.dll -noappdomain -parallel none -xml resultado.xml
+# An xdg-open first on PATH that writes down the page it is asked for instead of opening a browser.
+mkdir bin && printf '#!/bin/sh\necho "$1" >> "%s/xdg-open.txt"\n' "$dir" > bin/xdg-open && chmod +x bin/xdg-open
+PATH="$dir/bin:$PATH" MONO_IOMAP=all timeout 900 mono xunit.console.exe Pritavio.Tests.dll -noappdomain -parallel none -xml resultado.xml
 rc=$?
 totals=$(grep -o '<assembly [^>]*>' resultado.xml 2>/dev/null)
 passed=$(echo "$totals" | grep -o ' passed="[0-9]*"' | grep -o '[0-9]*')
