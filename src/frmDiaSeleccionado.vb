@@ -26,7 +26,8 @@ Public Class frmDiaSeleccionado
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Any error in this handler is skipped and execution continues with the next line.
+        ' Any error in this handler is skipped and execution continues with the next line; a failed
+        ' save or delete is reported below and the window stays open with the note.
         On Error Resume Next
         Dim frm As New Form
         ' An empty note removes the day's file instead of saving it, so that day is no longer
@@ -40,6 +41,10 @@ Public Class frmDiaSeleccionado
 
             Salida.WriteLine(txtRecordatorio.Text)
             Salida.Close()
+        End If
+        If Err.Number <> 0 Then
+            MessageBox.Show("No se ha podido guardar el recordatorio", "Recordatorio", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End If
 
         ' This runs after the file is written or deleted, so open calendars found by the title

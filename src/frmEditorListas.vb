@@ -14,10 +14,11 @@ Public Class frmEditorListas
         ' If there is no file, the list starts empty.
         If Not (File.Exists(Ruta)) Then Exit Sub
         entrada = New StreamReader(Ruta)
-        ' Reading stops at the line "fin", the end marker that Button3 writes after the items.
+        ' Reading stops at the line "fin", the end marker that Button3 writes after the items, or at
+        ' the end of a file that lacks it.
         Do While cont = False
             línea = entrada.ReadLine()
-            If Not (línea = "fin") Then            'esta linea puede parecer un poco confusa pero está perfectamente colocada, así que si se hace jugar a los parentesis ibera ibera, se verá que está totalmente ubicada
+            If Not (línea = "fin" Or línea Is Nothing) Then            'esta linea puede parecer un poco confusa pero está perfectamente colocada, así que si se hace jugar a los parentesis ibera ibera, se verá que está totalmente ubicada
                 Lista.Items.Add(línea)
             Else
                 entrada.Close()
@@ -31,7 +32,8 @@ Public Class frmEditorListas
     Private Sub Añadir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Añadir.Click
         Dim cont As Integer
 
-        If (Nuevo.Text = "") Then Exit Sub
+        ' "fin" is the end marker of the file, so it cannot be an item.
+        If (Nuevo.Text = "" Or Nuevo.Text = "fin") Then Exit Sub
         For cont = 0 To Lista.Items.Count - 1
             ' A duplicate is not added; the text is selected again so it can be edited.
             If (Lista.Items(cont) = Nuevo.Text) Then

@@ -202,7 +202,8 @@ Public Class frmEstadisticas
             Next
         Next
         For c = 0 To NumeroPacientes - 1
-            ' "???" marks a blank or future birth date and is counted in the "No indicada" group.
+            ' "???" marks a blank, unreadable or future birth date and is counted in the "No
+            ' indicada" group.
             If Nacimiento(c) = "???" Then
                 GrupoEdad(7) = GrupoEdad(7) + 1
                 Continue For
@@ -325,8 +326,8 @@ Public Class frmEstadisticas
         '   Edad    --> Edad del Trabajador
         '******************************************************************************************************************
 On Error Resume Next
-        ' Blank dates become "???" before CDate is tried.
-        If Edad.Trim = "" Then
+        ' Blank or unreadable dates become "???" before CDate is tried.
+        If Edad.Trim = "" Or Not IsDate(Edad) Then
             Edad = "???"
             Exit Sub
         End If
@@ -339,9 +340,10 @@ On Error Resume Next
         FechaNacimiento = CDate(Edad)
         Fecha_Comparacion = Date.Now
         Diferencia_Tiempo = Fecha_Comparacion.Subtract(FechaNacimiento)
-        ' Whole days over 365, floored: 3660 days gives 10. Leap days are not counted, so 14609
-        ' days, the day before a 40th birthday, already gives 40.
-        Edad_Aux = Int(Diferencia_Tiempo.Days / 365)
+        ' Whole years, one less until this year's birthday has come: the day before a 40th
+        ' birthday gives 39.
+        Edad_Aux = Fecha_Comparacion.Year - FechaNacimiento.Year
+        If Fecha_Comparacion < FechaNacimiento.AddYears(Edad_Aux) Then Edad_Aux = Edad_Aux - 1
 
         If Edad_Aux > 0 Then
             Edad = Edad_Aux.ToString

@@ -7,8 +7,8 @@ Public Class frmGenerarConsentimiento
         txtNombre.Text = complementos.Nombre
 
         Dim forma As Form
-        ' From here on any runtime error, such as an open child that is not a frmPaciente or an
-        ' unparseable birth date, is skipped and execution continues with the next statement.
+        ' From here on any runtime error, such as an open child that is not a frmPaciente, is skipped
+        ' and execution continues with the next statement.
         On Error Resume Next
         For Each forma In Me.MdiParent.MdiChildren
             ' The patient window is found by its caption matching complementos.Nombre.
@@ -20,7 +20,8 @@ Public Class frmGenerarConsentimiento
                 Dim fecha_nacimiento As Date
                 'Calculo de edad
                 On Error Resume Next
-                If forma_paciente.txtFecha.Text.Trim = "" Then
+                ' A blank or unreadable birth date leaves the age blank.
+                If forma_paciente.txtFecha.Text.Trim = "" Or Not IsDate(forma_paciente.txtFecha.Text) Then
                     txtEdad.Text = ""
                     ' Exit Sub also ends the loop over open windows.
                     Exit Sub
@@ -31,9 +32,10 @@ Public Class frmGenerarConsentimiento
                     Dim fecha_actual As Date = DateTime.Now
                     Dim diferencia As TimeSpan = fecha_actual.Subtract(fecha_nacimiento)
                     Dim EDAD As Integer
-                    ' Whole days divided by 365, truncated. For example, 3653 days gives 10. A
-                    ' future birth date gives a negative value and a blank age.
-                    EDAD = Int(diferencia.Days / 365)
+                    ' Whole years, one less until this year's birthday has come. A future birth date
+                    ' gives a negative value and a blank age.
+                    EDAD = fecha_actual.Year - fecha_nacimiento.Year
+                    If fecha_actual < fecha_nacimiento.AddYears(EDAD) Then EDAD = EDAD - 1
                     If EDAD > 0 Then
                         txtEdad.Text = EDAD.ToString
                     ElseIf EDAD = 0 Then

@@ -37,10 +37,10 @@ Public Class frmPaciente
         If System.IO.File.Exists(Application.StartupPath + "\Sistema\local.dat") Then
             MiStream = New StreamReader(Application.StartupPath + "\Sistema\local.dat")
             ' Reading stops at a line reading exactly "fin", and that line is not added to the
-            ' list.
+            ' list, or at the end of a file that lacks it.
             While Continuar = True
                 Poblacion = MiStream.ReadLine
-                If Poblacion = "fin" Then Exit While Else txtPoblacion.Items.Add(Poblacion)
+                If Poblacion = "fin" Or Poblacion Is Nothing Then Exit While Else txtPoblacion.Items.Add(Poblacion)
             End While
             MiStream.Close()
         End If
@@ -52,7 +52,7 @@ Public Class frmPaciente
             ' match a Case label in txtCompañia_TextChanged.
             While Continuar2 = True
                 Compania = MiStream2.ReadLine
-                If Compania = "fin" Then Exit While Else txtCompañia.Items.Add(Compania)
+                If Compania = "fin" Or Compania Is Nothing Then Exit While Else txtCompañia.Items.Add(Compania)
             End While
             MiStream2.Close()
         End If
@@ -99,31 +99,32 @@ Public Class frmPaciente
     End Sub
 
     ''' <summary>
-    ''' Age is shown in whole years (days / 365, rounded down), and under one year in whole months
-    ''' (days / 30). For example, 400 days shows 1 año and 200 days shows 6 meses. A blank date
-    ''' shows "???".
+    ''' Age is shown in whole years, counted from the last birthday, and under one year in whole
+    ''' months (days / 30). For example, 400 days shows 1 año and 200 days shows 6 meses. A blank or
+    ''' unreadable date shows "???".
     ''' </summary>
     Private Sub CalculaEdad()
-        ' This runs on every keystroke in txtFecha, so incomplete dates reach CDate. Errors
-        ' continue with the next statement instead of raising.
+        ' This runs on every keystroke in txtFecha, so incomplete dates arrive here; those that
+        ' cannot be read show "???". Errors continue with the next statement instead of raising.
         On Error Resume Next
         On Error Resume Next
-        If txtFecha.Text.Trim = "" Then
+        If txtFecha.Text.Trim = "" Or Not IsDate(txtFecha.Text) Then
             Edad.Text = "???"
             Exit Sub
         End If
 
         Dim Nacimiento As Date = CDate(txtFecha.Text)
         Dim Años As Integer
-        Años = Int(Now.Subtract(Nacimiento).Days / 365)
+        Años = Now.Year - Nacimiento.Year
+        If Now < Nacimiento.AddYears(Años) Then Años = Años - 1
 
         If Años > 0 Then
             Edad.Text = Años.ToString & " años de edad"
         ElseIf Años = 0 Then
-            ' Años = 0 covers 0 to 364 days.
+            ' Años = 0 covers the time before the first birthday.
             Edad.Text = Int(Now.Subtract(Nacimiento).Days / 30).ToString & " meses de edad"
         Else
-            ' Int rounds down, so a birth date even one day in the future gives -1 and lands here.
+            ' A birth date even one day in the future gives -1 and lands here.
             Edad.Text = "???"
         End If
     End Sub
@@ -261,6 +262,7 @@ Public Class frmPaciente
         ' timer uses the presence of that file to blink the icon.
         If txtNotas.Text.Trim = "" Then
             System.IO.File.Delete(Application.StartupPath + "\Pacientes\" + Me.Text + ".not")
+            Form1.Estadisticas()
         Else
             Dim Notas As New StreamWriter(Application.StartupPath + "\Pacientes\" + Me.Text + ".not")
             Notas.Write(txtNotas.Text)

@@ -86,10 +86,8 @@ Public Class frmRecuperar
                 ' Keeping the existing file means doing nothing.
                 If RB1.Checked = True Then
                 ElseIf RB2.Checked = True Then
-                    ' File.Copy without overwrite fails when the target exists, so the existing
-                    ' file is deleted first.
-                    IO.File.Delete(Origen & "\" & File.Substring(Destino.Length + 1))
-                    IO.File.Copy(File, Origen & "\" & File.Substring(Destino.Length + 1))
+                    ' The copy overwrites the existing file, which stays as it was if the copy fails.
+                    IO.File.Copy(File, Origen & "\" & File.Substring(Destino.Length + 1), True)
                 End If
             Else ' El archivo no existia en destino
                 IO.File.Copy(File, Origen & "\" & File.Substring(Destino.Length + 1))

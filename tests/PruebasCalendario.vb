@@ -43,6 +43,17 @@ Public Class PruebasCalendario
                Assert.False(File.Exists(Fichero))
                Assert.Equal({Otro}, Negritas(Calendario))
 
+               ' Si no se puede guardar, se avisa y la nota sigue en la ventana
+               Directory.Delete(Ruta("Recordatorios"), True)
+               Recordatorio = Elegir(Calendario, Dia)
+               Recordatorio.txtRecordatorio.Text = "Pedir analitica"
+               Contestar(DialogResult.OK)
+               Recordatorio.Button1.PerformClick()
+               Directory.CreateDirectory(Ruta("Recordatorios"))
+               Assert.False(Recordatorio.IsDisposed)
+               Assert.Equal("Pedir analitica", Recordatorio.txtRecordatorio.Text)
+               Assert.Equal(0, Pendientes())
+
                Principal.CalendarioToolStripMenuItem.PerformClick()
                Assert.Empty(Principal.MdiChildren.OfType(Of frmCalendario))
            End Sub)

@@ -49,6 +49,11 @@ Public Class PruebasConsentimiento
                Assert.Equal({Space(8), Space(9)}, {Consentimiento.Edad, Consentimiento.EdadRepre})
                Assert.Contains("de " & Space(8) & " años", Consentimiento.txtInforme.Text)
                Assert.Contains("de " & Space(9) & " años", Consentimiento.txtInforme.Text)
+
+               ' Una fecha que no se puede leer tambien deja la edad vacia
+               Pacientes({"Eva Sanz", "", "", "", "", "", "31/02/1980"})
+               AbrirPaciente("Eva Sanz").ToolStripButton7.PerformClick()
+               Assert.Equal("", Ventana(Of frmGenerarConsentimiento)().txtEdad.Text)
            End Sub)
     End Sub
 End Class

@@ -17,22 +17,24 @@ Public Class PruebasHerramientas
                Assert.Empty(Principal.MdiChildren.OfType(Of frmEstadisticas))
                Pacientes({"Ana Ruiz", "", "", "Jerez", "", "Sanitas", "01/02/1980"},
                          {"Luis Gil", "", "", "Cadiz", "", "Adelas", "01/02/1950"},
-                         {"Eva Sanz", "", "", "Jerez", "", "Sanitas", "01/02/1995"})
+                         {"Eva Sanz", "", "", "Jerez", "", "Sanitas", "01/02/1995"},
+                         {"Rosa Paz", "", "", "Jerez", "", "Sanitas", "31/02/1980"})
                Principal.ToolStripButton4.PerformClick()
                Dim Graficas = Ventana(Of frmEstadisticas)()
                Graficas.Button1.PerformClick()
                Assert.Equal({"Sanitas", "Adeslas", Nothing}, CType(Campo(Graficas, "Titulo"), String()).Take(3))
-               Assert.Equal({2, 1, 0}, CType(Campo(Graficas, "Valores"), Integer()).Take(3))
+               Assert.Equal({3, 1, 0}, CType(Campo(Graficas, "Valores"), Integer()).Take(3))
                Graficas.Button2.PerformClick()
                Assert.Equal({"Jerez de la Frontera", "Cadiz", Nothing}, CType(Campo(Graficas, "Titulo"), String()).Take(3))
                Graficas.Button3.PerformClick()
-               Assert.Equal({"66 %", "33 %", "0 %"}, CType(Campo(Graficas, "Valor"), String()).Take(3))
+               Assert.Equal({"75 %", "25 %", "0 %"}, CType(Campo(Graficas, "Valor"), String()).Take(3))
                Graficas.Button4.PerformClick()
-               Assert.Equal({"66 %", "33 %", "0 %"}, CType(Campo(Graficas, "Valor"), String()).Take(3))
+               Assert.Equal({"75 %", "25 %", "0 %"}, CType(Campo(Graficas, "Valor"), String()).Take(3))
                Graficas.Button5.PerformClick()
-               Assert.Equal({0, 0, 0, 1, 1, 0, 1, 0}, CType(Campo(Graficas, "Valores"), Integer()))
+               ' Una fecha que no se puede leer cuenta como no indicada
+               Assert.Equal({0, 0, 0, 1, 1, 0, 1, 1}, CType(Campo(Graficas, "Valores"), Integer()))
                Graficas.Button6.PerformClick()
-               Assert.Equal({"0 %", "0 %", "0 %", "33 %", "33 %", "0 %", "33 %", "0 %"}, CType(Campo(Graficas, "Valor"), String()))
+               Assert.Equal({"0 %", "0 %", "0 %", "25 %", "25 %", "0 %", "25 %", "25 %"}, CType(Campo(Graficas, "Valor"), String()))
            End Sub)
     End Sub
 
@@ -73,6 +75,13 @@ Public Class PruebasHerramientas
                Editor.Añadir.PerformClick()
                Editor.Button2.PerformClick()
                Assert.False(File.Exists(Ruta("Sistema/compa.dat")))
+
+               ' Una lista sin la linea "fin" se lee hasta el final
+               File.WriteAllLines(Ruta("Sistema/local.dat"), {"Jerez"})
+               Principal.EditorDeListaDeCiudadesPredeterminadasToolStripMenuItem1.PerformClick()
+               Assert.Equal({"Jerez"}, Ventana(Of frmEditorListas)().Lista.Items.Cast(Of String)())
+               Limpiar()
+               Assert.Equal({"Jerez"}, AbrirPaciente("Ana Ruiz").txtPoblacion.Items.Cast(Of String)())
            End Sub)
     End Sub
 
@@ -140,6 +149,17 @@ Public Class PruebasHerramientas
                Contestar(DialogResult.OK)
                Recuperar.Button1.PerformClick()
                Assert.Equal("guardada", File.ReadAllText(Ruta("Pacientes/Ana Ruiz.dat")))
+
+               ' Si la copia falla, el fichero que habia se conserva
+               File.WriteAllText(Ruta("Pacientes/Ana Ruiz.dat"), "actual")
+               Using Bloqueo As New FileStream(Copia & "/Pacientes/Ana Ruiz.dat", FileMode.Open, FileAccess.Read, FileShare.None)
+                   Contestar(DialogResult.OK)
+                   Assert.ThrowsAny(Of IOException)(Sub() Recuperar.Button1.PerformClick())
+               End Using
+               For Each Progreso In Application.OpenForms.OfType(Of frmCopia)().ToArray()
+                   Progreso.Close()
+               Next
+               Assert.Equal("actual", File.ReadAllText(Ruta("Pacientes/Ana Ruiz.dat")))
            End Sub)
     End Sub
 End Class
