@@ -335,11 +335,10 @@ On Error Resume Next
         '=================================================================
         '	         Calculo de la Edad del Trabajador
         '=================================================================
-        Dim FechaNacimiento As Date, Fecha_Comparacion As Date, Diferencia_Tiempo As TimeSpan, Edad_Aux As Integer
+        Dim FechaNacimiento As Date, Fecha_Comparacion As Date, Edad_Aux As Integer
 
         FechaNacimiento = CDate(Edad)
         Fecha_Comparacion = Date.Now
-        Diferencia_Tiempo = Fecha_Comparacion.Subtract(FechaNacimiento)
         ' Whole years, one less until this year's birthday has come: the day before a 40th
         ' birthday gives 39.
         Edad_Aux = Fecha_Comparacion.Year - FechaNacimiento.Year

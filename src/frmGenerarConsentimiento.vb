@@ -30,7 +30,6 @@ Public Class frmGenerarConsentimiento
                     fecha_nacimiento = CDate(forma_paciente.txtFecha.Text)
                     'Fecha actual
                     Dim fecha_actual As Date = DateTime.Now
-                    Dim diferencia As TimeSpan = fecha_actual.Subtract(fecha_nacimiento)
                     Dim EDAD As Integer
                     ' Whole years, one less until this year's birthday has come. A future birth date
                     ' gives a negative value and a blank age.
