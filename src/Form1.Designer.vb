@@ -37,7 +37,7 @@ Partial Class Form1
         Me.SalirSinGuardarLosCambiosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HerramientasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ConfiguracionDelProgramaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DddToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PersonalizarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EditorDeListaDeCiudadesPredeterminadasToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.EditorDeListaDeCompañiasPredeterminadasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator()
@@ -181,18 +181,18 @@ Partial Class Form1
         '
         'ConfiguracionDelProgramaToolStripMenuItem
         '
-        Me.ConfiguracionDelProgramaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DddToolStripMenuItem, Me.EditorDeListaDeCiudadesPredeterminadasToolStripMenuItem1, Me.EditorDeListaDeCompañiasPredeterminadasToolStripMenuItem})
+        Me.ConfiguracionDelProgramaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PersonalizarToolStripMenuItem, Me.EditorDeListaDeCiudadesPredeterminadasToolStripMenuItem1, Me.EditorDeListaDeCompañiasPredeterminadasToolStripMenuItem})
         Me.ConfiguracionDelProgramaToolStripMenuItem.Image = CType(resources.GetObject("ConfiguracionDelProgramaToolStripMenuItem.Image"), System.Drawing.Image)
         Me.ConfiguracionDelProgramaToolStripMenuItem.Name = "ConfiguracionDelProgramaToolStripMenuItem"
         Me.ConfiguracionDelProgramaToolStripMenuItem.Size = New System.Drawing.Size(228, 22)
         Me.ConfiguracionDelProgramaToolStripMenuItem.Text = "Configuracion del programa"
         '
-        'DddToolStripMenuItem
+        'PersonalizarToolStripMenuItem
         '
-        Me.DddToolStripMenuItem.Image = CType(resources.GetObject("DddToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.DddToolStripMenuItem.Name = "DddToolStripMenuItem"
-        Me.DddToolStripMenuItem.Size = New System.Drawing.Size(302, 22)
-        Me.DddToolStripMenuItem.Text = "Personalizar"
+        Me.PersonalizarToolStripMenuItem.Image = CType(resources.GetObject("PersonalizarToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.PersonalizarToolStripMenuItem.Name = "PersonalizarToolStripMenuItem"
+        Me.PersonalizarToolStripMenuItem.Size = New System.Drawing.Size(302, 22)
+        Me.PersonalizarToolStripMenuItem.Text = "Personalizar"
         '
         'EditorDeListaDeCiudadesPredeterminadasToolStripMenuItem1
         '
@@ -493,7 +493,7 @@ Partial Class Form1
     Friend WithEvents RecuperarCopiaDeSeguridadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EstadisticasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ConfiguracionDelProgramaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DddToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PersonalizarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditorDeListaDeCiudadesPredeterminadasToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditorDeListaDeCompañiasPredeterminadasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator

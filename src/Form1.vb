@@ -593,7 +593,7 @@ Public Class Form1
         f.Show()
     End Sub
 
-    Private Sub DddToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DddToolStripMenuItem.Click
+    Private Sub PersonalizarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PersonalizarToolStripMenuItem.Click
         Personalizar()
     End Sub
 

@@ -26,9 +26,9 @@ Public Class PruebasConfiguracion
                Pacientes({"Ana Ruiz", ""})
                Control(AbrirPaciente("Ana Ruiz"), "N"c)
                Assert.Contains("Dr. Nuevo", Ventana(Of frmInforme)().txtInforme.Text)
-               Principal.DddToolStripMenuItem.PerformClick()
+               Principal.PersonalizarToolStripMenuItem.PerformClick()
                Assert.Equal("Pediatría", Ventana(Of frmPersonalizar)().txtEspecialidad.Text)
-               Principal.DddToolStripMenuItem.PerformClick()
+               Principal.PersonalizarToolStripMenuItem.PerformClick()
                Assert.Empty(Principal.MdiChildren.OfType(Of frmPersonalizar))
            End Sub)
         ' El siguiente arranque ya no pregunta
