@@ -361,12 +361,11 @@ Public Class Form1
         ' The help page opens in the program associated with .htm files. Without the file the
         ' click does nothing.
         If System.IO.File.Exists(Application.StartupPath & "\Ayuda.htm") Then
-            Dim objHelp As Process
             Try
-                objHelp = Process.Start(Application.StartupPath + "\Ayuda.htm")
+                Process.Start(Application.StartupPath + "\Ayuda.htm")
             Catch ex As System.ComponentModel.Win32Exception
                 ' Mono no abre un documento con su programa asociado: se lo pasamos a xdg-open
-                objHelp = Process.Start("xdg-open", """" & IO.Path.Combine(Application.StartupPath, "Ayuda.htm") & """")
+                Process.Start("xdg-open", """" & IO.Path.Combine(Application.StartupPath, "Ayuda.htm") & """")
             End Try
         End If
     End Sub
@@ -514,7 +513,7 @@ Public Class Form1
         'Copio toda la carpeta indicada
         Dim Lista As String()
         Dim Item As String
-        Dim Digamos As String = Application.StartupPath + Lugar
+        Dim Origen As String = Application.StartupPath + Lugar
 
         Dim Destino As String = Directorio + "\Backup Pritavio" + Lugar
         ' Also creates "Backup Pritavio" when needed, and does nothing if the folder is already
@@ -540,9 +539,9 @@ Public Class Form1
         Lista = Directory.GetFiles(Application.StartupPath + Lugar)
         For Each Item In Lista
             ' Substring drops the source folder and its backslash, leaving the file name. Example:
-            ' Digamos "C:\App\Pacientes" (16 chars) and Item "C:\App\Pacientes\x.dat" give
+            ' Origen "C:\App\Pacientes" (16 chars) and Item "C:\App\Pacientes\x.dat" give
             ' "x.dat", copied to Directorio + "\Backup Pritavio\Pacientes\x.dat".
-            System.IO.File.Copy(Item, Destino + "\" + Item.Substring(Digamos.Length + 1))
+            System.IO.File.Copy(Item, Destino + "\" + Item.Substring(Origen.Length + 1))
         Next
     End Sub
 
@@ -714,20 +713,17 @@ Public Class Form1
     End Sub
 
     Private Sub Externo1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Externo1.Click
-        Dim objHelp As Process
         ' Reachable only while Externo1 is visible, which needs a non-empty path. Process.Start
         ' also opens a document with its associated program.
-        objHelp = Process.Start(RutasExternos(0))
+        Process.Start(RutasExternos(0))
     End Sub
 
     Private Sub Externo2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Externo2.Click
-        Dim objHelp As Process
-        objHelp = Process.Start(RutasExternos(1))
+        Process.Start(RutasExternos(1))
     End Sub
 
     Private Sub Externo3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Externo3.Click
-        Dim objHelp As Process
-        objHelp = Process.Start(RutasExternos(2))
+        Process.Start(RutasExternos(2))
     End Sub
 
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
