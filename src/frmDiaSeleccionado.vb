@@ -29,7 +29,7 @@ Public Class frmDiaSeleccionado
         ' Any error in this handler is skipped and execution continues with the next line; a failed
         ' save or delete is reported below and the window stays open with the note.
         On Error Resume Next
-        Dim frm As New Form
+        Dim frm As Form
         ' An empty note removes the day's file instead of saving it, so that day is no longer
         ' marked.
         If txtRecordatorio.Text = "" Then

@@ -123,7 +123,7 @@ Public Class frmEstadisticas
                 v = strm.ReadLine
                 v = strm.ReadLine
 
-                Ciudad(c) = CStr(strm.ReadLine)
+                Ciudad(c) = strm.ReadLine
                 ' Spelling variants of one city are folded into a single name, so they count as
                 ' one bar.
                 If Ciudad(c) = "Puerto de Santa Maria" Then
@@ -325,7 +325,6 @@ Public Class frmEstadisticas
         'DEVUELVE :
         '   Edad    --> Edad del Trabajador
         '******************************************************************************************************************
-On Error Resume Next
         ' Blank or unreadable dates become "???" before CDate is tried.
         If Edad.Trim = "" Or Not IsDate(Edad) Then
             Edad = "???"

@@ -19,7 +19,6 @@ Public Class frmGenerarConsentimiento
                 txtDireccionRepresentante.Text = txtDireccion.Text
                 Dim fecha_nacimiento As Date
                 'Calculo de edad
-                On Error Resume Next
                 ' A blank or unreadable birth date leaves the age blank.
                 If forma_paciente.txtFecha.Text.Trim = "" Or Not IsDate(forma_paciente.txtFecha.Text) Then
                     txtEdad.Text = ""

@@ -107,7 +107,6 @@ Public Class frmPaciente
         ' This runs on every keystroke in txtFecha, so incomplete dates arrive here; those that
         ' cannot be read show "???". Errors continue with the next statement instead of raising.
         On Error Resume Next
-        On Error Resume Next
         If txtFecha.Text.Trim = "" Or Not IsDate(txtFecha.Text) Then
             Edad.Text = "???"
             Exit Sub
@@ -221,9 +220,9 @@ Public Class frmPaciente
 
 #Region "Fecha de nacimiento"
     Private Sub txtFecha_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtFecha.KeyPress
-        ' Only digits, "/", "-" and backspace (Chr(8)) are accepted from the keyboard. Pasted text
+        ' Only digits, "/", "-" and backspace (vbBack) are accepted from the keyboard. Pasted text
         ' does not pass through KeyPress.
-        Dim permitidos As String = "0123456789/-" & Chr(8)
+        Dim permitidos As String = "0123456789/-" & vbBack
         'choose here what to allow
         If InStr(permitidos, e.KeyChar, CompareMethod.Text) = 0 Then e.Handled = True Else e.Handled = False
 
@@ -281,7 +280,7 @@ Public Class frmPaciente
 #Region "Telefono"
     Private Sub txtTelefono_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTelefono.KeyPress
         ' Only digits and backspace are accepted from the keyboard.
-        Dim permitidos As String = "0123456789" & Chr(8)
+        Dim permitidos As String = "0123456789" & vbBack
         'choose here what to allow
         If InStr(permitidos, e.KeyChar, CompareMethod.Text) = 0 Then e.Handled = True Else e.Handled = False
 
