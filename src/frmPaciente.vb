@@ -3,7 +3,7 @@ Public Class frmPaciente
 
 #Region "Declaraciones"
     Public Icono As Icon ' icono original
-    Public Icono1 As Icon ' icono de alerta
+    Public IconoAlerta As Icon ' icono de alerta
     ''' <summary>
     ''' While True, FormClosing applies complementos.Guardamos. The Ctrl+S path and FormClosing itself
     ''' set it False.
@@ -30,7 +30,7 @@ Public Class frmPaciente
         ' restored.
         Icono = Me.Icon
         Dim O As New Iconizador
-        Icono1 = O.Icon
+        IconoAlerta = O.Icon
         O.Dispose()
 
 
@@ -515,7 +515,7 @@ Public Class frmPaciente
         If System.IO.File.Exists(Application.StartupPath + "\Pacientes\" + Me.Text + ".not") Then
             parity += 1
             If parity = 1 Then
-                Me.Icon = Icono1
+                Me.Icon = IconoAlerta
             Else
                 If parity = 2 Then
                     parity = 0

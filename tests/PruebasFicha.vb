@@ -106,7 +106,7 @@ Public Class PruebasFicha
                    Esperar(100)
                    Iconos.Add(Ficha.Icon)
                Next
-               Assert.Equal({Ficha.Icono, Ficha.Icono1}.OrderBy(Function(i) i.GetHashCode), Iconos.OrderBy(Function(i) i.GetHashCode))
+               Assert.Equal({Ficha.Icono, Ficha.IconoAlerta}.OrderBy(Function(i) i.GetHashCode), Iconos.OrderBy(Function(i) i.GetHashCode))
                Ficha.TabControl1.SelectedIndex = 2
                Ficha.Button1.PerformClick()
                Assert.False(File.Exists(Ruta("Pacientes/Ana Ruiz.not")))
