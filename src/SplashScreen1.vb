@@ -10,6 +10,7 @@ Public NotInheritable Class SplashScreen1
         Temporizador += 1
         ' Timer1 ticks every 1000 ms, so the fourth tick, about four seconds in, ends the splash.
         If Temporizador > 3 Then
+            Timer1.Stop()
             If File.Exists(Application.StartupPath & "\Sistema\ini.mis") Then
                 ' Si el archivo existe, mostrar el mensaje previo...
                 Dim frm As New frmMensajeInicial

@@ -89,6 +89,8 @@ Public Class PruebasConfiguracion
            End Sub)
         Reiniciar()
         UI(Sub()
+               ' Se muestra una sola vez, aunque pasen mas segundos
+               Esperar(2000)
                Dim Mensaje = Application.OpenForms.OfType(Of frmMensajeInicial).Single()
                Assert.Equal("Revisar las analíticas pendientes", Mensaje.txtMensaje.Text)
                Mensaje.Button1.PerformClick()
