@@ -16,9 +16,9 @@ Public Class frmRecuperar
 
         If FolderBrowser.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
         ' Only the Backup Pritavio folder itself is accepted, matched case-insensitively: "D:\Backup
-        ' Pritavio" passes, but "D:\Backup Pritavio\Recetas" is rejected because of the backslash
-        ' after the name.
-        If InStr(FolderBrowser.SelectedPath, "Backup Pritavio\", vbTextCompare) > 0 Then
+        ' Pritavio" passes, but "D:\Backup Pritavio\Recetas" is rejected because of the separator
+        ' after the name, the one the running system puts in the chosen path.
+        If InStr(FolderBrowser.SelectedPath, "Backup Pritavio" & IO.Path.DirectorySeparatorChar, vbTextCompare) > 0 Then
             Valido = False
         Else
             If InStr(FolderBrowser.SelectedPath, "Backup Pritavio", vbTextCompare) > 0 Then

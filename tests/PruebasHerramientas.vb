@@ -129,13 +129,16 @@ Public Class PruebasHerramientas
                Dim Mensajes As New List(Of String)
                AddHandler Recuperar.Label1.TextChanged, Sub() Mensajes.Add(Recuperar.Label1.Text)
 
-               ' Sin nada marcado, o con otra carpeta, no se recupera nada
+               ' Sin nada marcado, o con otra carpeta o una de dentro de la copia, no se recupera nada
                Recuperar.Button1.PerformClick()
                Recuperar.CB1.Checked = True
-               Recuperar.FolderBrowser.SelectedPath = Ruta("Recuperar")
-               Contestar(DialogResult.OK)
-               Recuperar.Button1.PerformClick()
+               For Each Carpeta In {Ruta("Recuperar"), Copia & "/Pacientes"}
+                   Recuperar.FolderBrowser.SelectedPath = Carpeta
+                   Contestar(DialogResult.OK)
+                   Recuperar.Button1.PerformClick()
+               Next
                Assert.Equal({"Seleccione al menos un elemento a guardar", "Seleccione la ubicacion de la carpeta Backup Pritavio",
+                             "Directorio NO valido", "Seleccione la ubicacion de la carpeta Backup Pritavio",
                              "Directorio NO valido", "Seleccione la ubicacion de la carpeta Backup Pritavio"}, Mensajes)
                Assert.False(File.Exists(Ruta("Pacientes/Luis Gil.dat")))
 
